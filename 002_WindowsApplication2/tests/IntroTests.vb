@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports WindowsApplication2
-Imports Xunit
-
 Public Class IntroTests
 
     Private Class ActivatedForm1
