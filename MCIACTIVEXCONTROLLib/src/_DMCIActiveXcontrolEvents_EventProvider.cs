@@ -15,7 +15,6 @@ namespace MCIACTIVEXCONTROLLib
 
 		private void Init()
 		{
-			IConnectionPoint connectionPoint = null;
 			// Interface id of the outgoing event interface, built from bytes; it must match the
 			// one the control exposes.
 			Guid iid = new Guid(new byte[]
@@ -38,8 +37,7 @@ namespace MCIACTIVEXCONTROLLib
 				158
 			});
 			// Looked up only when Init runs, so the connection point stays null until then.
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out connectionPoint);
-			this.m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out this.m_ConnectionPoint);
 			// Holds sink helpers so each can be unadvised later.
 			this.m_aEventSinkHelpers = new ArrayList();
 		}
