@@ -15,27 +15,8 @@ namespace MCIACTIVEXCONTROLLib
 
 		private void Init()
 		{
-			// Interface id of the outgoing event interface, built from bytes; it must match the
-			// one the control exposes.
-			Guid iid = new Guid(new byte[]
-			{
-				207,
-				57,
-				145,
-				26,
-				148,
-				95,
-				211,
-				17,
-				172,
-				185,
-				0,
-				64,
-				199,
-				41,
-				108,
-				158
-			});
+			// Interface id of the outgoing event interface; it must match the one the control exposes.
+			Guid iid = typeof(_DMCIActiveXcontrolEvents).GUID;
 			// Looked up only when Init runs, so the connection point stays null until then.
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out this.m_ConnectionPoint);
 			// Holds sink helpers so each can be unadvised later.
